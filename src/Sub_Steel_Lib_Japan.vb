@@ -1,0 +1,3 @@
+Partial Module Sub_Steel_Lib_Japan
+
+End Module

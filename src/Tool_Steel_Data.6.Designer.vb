@@ -1,0 +1,55 @@
+Partial Class Tool_Steel_Data
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Cmb7_2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Txb7_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Cmb7_1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Txb7_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Dgv_7 As System.Windows.Forms.DataGridView
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents TabPage10 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txb_y_ As System.Windows.Forms.TextBox
+    Friend WithEvents Txb_x2y2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txb_x1y2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txb_x2y1 As System.Windows.Forms.TextBox
+    Friend WithEvents Txb_x1y1 As System.Windows.Forms.TextBox
+    Friend WithEvents Txb_x1_ As System.Windows.Forms.TextBox
+    Friend WithEvents Txb_x_ As System.Windows.Forms.TextBox
+    Friend WithEvents Txb_x2_ As System.Windows.Forms.TextBox
+    Friend WithEvents Txb_y2_ As System.Windows.Forms.TextBox
+    Friend WithEvents Txb_xy As System.Windows.Forms.TextBox
+    Friend WithEvents Txb_y1_ As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txb_x1 As System.Windows.Forms.TextBox
+    Friend WithEvents Txb_x As System.Windows.Forms.TextBox
+    Friend WithEvents Txb_x2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txb_y2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txb_y As System.Windows.Forms.TextBox
+    Friend WithEvents Txb_y1 As System.Windows.Forms.TextBox
+    Friend WithEvents Pic_Twop As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic_Onep As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_En As System.Windows.Forms.CheckBox
+    Friend WithEvents TabPage12 As System.Windows.Forms.TabPage
+    Friend WithEvents Cmb_UserSectionType As System.Windows.Forms.ComboBox
+    Friend WithEvents Btn_ShowMeaning As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cal_User As System.Windows.Forms.Button
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents Rtb_UserShow As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents Pic_Member_User As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel_tf As System.Windows.Forms.Panel
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_tf As System.Windows.Forms.Label
+    Friend WithEvents Txb_tf As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Panel_b As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_b As System.Windows.Forms.Label
+    Friend WithEvents Txb_b As System.Windows.Forms.TextBox
+End Class
