@@ -37,5 +37,10 @@ Partial Module Sub_Steel_Lib_British
     Public SHS_Cold_British(,) As String
 #End Region
 
+    ''' <summary>
+    ''' One row a type: the name shown in the tree, its classification and its table.
+    ''' </summary>
+    Public SteelType_British(,) As Object
+
 
 End Module

@@ -14,4 +14,9 @@ Partial Module Sub_Steel_Lib_China
     Public L2_China(,) As String
     Public P_China(,) As String
 
+    ''' <summary>
+    ''' One row a type: the name shown in the tree, its classification and its table.
+    ''' </summary>
+    Public SteelType_China(,) As Object
+
 End Module

@@ -16,4 +16,9 @@ Module Sub_Steel_Lib_Europe
     Public CHS_Europe As String(,)
     Public RHS_Europe As String(,)
     Public SHS_Europe As String(,)
+
+    ''' <summary>
+    ''' One row a type: the name shown in the tree, its classification and its table.
+    ''' </summary>
+    Public SteelType_Europe(,) As Object
 End Module

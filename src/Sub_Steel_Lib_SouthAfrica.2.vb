@@ -453,6 +453,10 @@ Partial Module Sub_Steel_Lib_SouthAfrica
             {"SHS285x285x10.0", "285", "10", "20", "84.3", "10700", "134000000", "939000", "1099000", "112", "212000000"}
         }
 
+        SteelType_SouthAfrica = {{"IPE", 0, IPE_SouthAfrica}, {"UB", 0, UB_SouthAfrica}, {"UC", 0, UC_SouthAfrica},
+                                 {"PC", 2, PC_SouthAfrica}, {"C", 3, C_SouthAfrica}, {"L", 4, L_SouthAfrica},
+                                 {"L2", 5, L2_SouthAfrica}, {"CHS", 6, CHS_SouthAfrica}, {"RHS", 7, RHS_SouthAfrica},
+                                 {"SHS", 8, SHS_SouthAfrica}}
     End Sub
 
 End Module

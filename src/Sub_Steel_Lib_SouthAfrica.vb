@@ -23,4 +23,9 @@ Module Sub_Steel_Lib_SouthAfrica
     Public RHS_SouthAfrica(,) As String
 
     Public SHS_SouthAfrica(,) As String
+
+    ''' <summary>
+    ''' One row a type: the name shown in the tree, its classification and its table.
+    ''' </summary>
+    Public SteelType_SouthAfrica(,) As Object
 End Module

@@ -9,14 +9,14 @@ Partial Public Class Tool_Steel_Data
     ''' Dim at class level declares Private instance fields, so each open instance of this form
     ''' keeps its own copy of this state.
     ''' </summary>
-    Dim Array_CountryName() As String
+    Dim Array_CountryName() As String = {"中国", "欧洲", "英国", "美国", "澳大利亚", "印度", "加拿大", "日本", "南非"}
     Dim Num_Country As Integer
     ''' <summary>
     ''' Elements typed Object must be converted before they can be used as a specific type. A
     ''' conversion that does not match the stored value throws InvalidCastException at run time, not
     ''' at compile time.
     ''' </summary>
-    Dim Array_SteelType() As Object
+    Dim Array_SteelType(8) As Object
     Dim Index_Country As Integer
     Dim Index_SteelType As Integer
     Dim Index_OneSteel As Integer
@@ -83,9 +83,9 @@ Partial Public Class Tool_Steel_Data
     Dim Index6_2 As Integer
     Dim Index7_1 As Integer
     Dim Index7_2 As Integer
-    Dim Unit_All() As Object
-    Dim Factor_All() As Object
-    Dim UserColumn_Type() As String
+    Dim Unit_All(6) As Object
+    Dim Factor_All(6) As Object
+    Dim UserColumn_Type() As String = {"H型钢", "圆管", "矩形管", "方管"}
     Dim Rows As Integer
     Dim Cols As Integer
     Dim Name_List() As String
@@ -106,10 +106,17 @@ Partial Public Class Tool_Steel_Data
     ''' follows the current culture's decimal separator unless a culture is passed, so "1.5" and
     ''' "1,5" can read differently on different machines.
     ''' </summary>
-    Dim Array_Height(,) As String
-    Dim Array_TimeSpace(,) As String
-    Dim Name_Height() As String
-    Dim Name_TimeSpace() As String
+    ' Column 1 brings a speed measured at the height of column 0 (m) to 10 m in open country:
+    ' the power law (10 / z) ^ 0.15 of terrain B of the Chinese load code.
+    Dim Array_Height(,) As String = {{"5", "1.1096"}, {"10", "1"}, {"15", "0.941"}, {"20", "0.9013"}, {"30", "0.8481"},
+                                     {"40", "0.8123"}, {"50", "0.7855"}, {"60", "0.7643"}, {"80", "0.732"}, {"100", "0.7079"}}
+    ' Column 1 brings a speed averaged over the time of column 0 to a 10-minute mean: the inverse
+    ' of the ratios to the 10-minute mean in the commentary of the Chinese load code (3s taken as
+    ' its instantaneous gust, 1.50).
+    Dim Array_TimeSpace(,) As String = {{"1h", "1.0638"}, {"10min", "1"}, {"5min", "0.9346"}, {"2min", "0.8621"}, {"1min", "0.8333"},
+                                        {"30s", "0.7937"}, {"20s", "0.7812"}, {"10s", "0.7407"}, {"5s", "0.7194"}, {"3s", "0.6667"}}
+    Dim Name_Height(9) As String
+    Dim Name_TimeSpace(9) As String
     ''' <summary>
     ''' PI is a Single field and holds 0 until code assigns it, so a formula that reads it before
     ''' then gets zero. As a Single it keeps about seven significant digits: Math.PI,
