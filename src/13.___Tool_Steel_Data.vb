@@ -882,6 +882,8 @@ Partial Public Class Tool_Steel_Data
 
     Private Sub Change_Text(ByVal Parent As Control)
         For Each Ctl As Control In Parent.Controls
+            ' Lists and input or result boxes keep what they hold.
+            If TypeOf Ctl Is ListControl OrElse TypeOf Ctl Is TextBoxBase Then Continue For
             For i As Integer = 0 To Text_Language.GetLength(0) - 1
                 If Ctl.Text = Text_Language(i, 0) Or Ctl.Text = Text_Language(i, 1) Then
                     Ctl.Text = Txt(Text_Language(i, 0))

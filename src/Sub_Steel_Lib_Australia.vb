@@ -23,4 +23,9 @@ Partial Module Sub_Steel_Lib_Australia
     Public SHS_Grade350_Australia(,) As String
     Public SHS_Grade450_Australia(,) As String
 
+    ''' <summary>
+    ''' One row a type: the name shown in the tree, its classification and its table.
+    ''' </summary>
+    Public SteelType_Australia(,) As Object
+
 End Module

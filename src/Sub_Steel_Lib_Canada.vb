@@ -17,4 +17,9 @@ Partial Module Sub_Steel_Lib_Canada
     Public HSS_Rect_A500_Canada(,) As String
     Public HSS_Square_G40_Canada(,) As String
     Public HSS_Square_A500_Canada(,) As String
+
+    ''' <summary>
+    ''' One row a type: the name shown in the tree, its classification and its table.
+    ''' </summary>
+    Public SteelType_Canada(,) As Object
 End Module

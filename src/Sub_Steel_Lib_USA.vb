@@ -20,6 +20,11 @@ Partial Module Sub_Steel_Lib_USA
     Public RHS_USA(,) As String
     Public SHS_USA(,) As String
 
+    ''' <summary>
+    ''' One row a type: the name shown in the tree, its classification and its table.
+    ''' </summary>
+    Public SteelType_USA(,) As Object
+
 #End Region
 
 End Module
