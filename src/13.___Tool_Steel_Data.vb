@@ -277,12 +277,11 @@ Partial Public Class Tool_Steel_Data
         Data_Current = SteelType(Index_SteelType, 2)
         Rows = Data_Current.GetLength(0)
         Cols = Data_Current.GetLength(1)
-        ReDim Designation_Current(Rows - 3), Units_Current(Cols - 1), Name_List(Cols - 1)
+        ReDim Designation_Current(Rows - 3), Units_Current(Cols - 1)
         For i As Integer = 2 To Rows - 1
             Designation_Current(i - 2) = Data_Current(i, 0).Trim
         Next
         For j As Integer = 0 To Cols - 1
-            Name_List(j) = Data_Current(0, j).Trim
             Units_Current(j) = Data_Current(1, j).Trim
         Next
         ListBox_Steel.Items.Clear()
