@@ -794,9 +794,13 @@ Partial Public Class Tool_Steel_Data
     End Sub
 
     ' Opens the address that the name of the resource raldavex.ys168.com carries, in the system's
-    ' browser.
+    ' browser; where the system does not take a bare address (Mono on Linux), xdg-open is given it.
     Private Sub LinkLabel1_LinkClicked() Handles LinkLabel1.LinkClicked
-        System.Diagnostics.Process.Start("http://raldavex.ys168.com")
+        Try
+            System.Diagnostics.Process.Start("http://raldavex.ys168.com")
+        Catch ex As System.ComponentModel.Win32Exception
+            System.Diagnostics.Process.Start("xdg-open", "http://raldavex.ys168.com")
+        End Try
     End Sub
 
 #Region "English / 中文"

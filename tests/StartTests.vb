@@ -26,4 +26,32 @@ Public Class StartTests
         Form.Button2.PerformClick()
         Assert.True(Form.IsDisposed)
     End Sub
+
+    <Fact>
+    Sub More_resources_hands_the_address_to_the_desktop_opener_and_the_window_stays_open()
+        Dim Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(Folder)
+        Dim Opener As String = IO.Path.Combine(Folder, "xdg-open"), Seen As String = Opener & ".log"
+        IO.File.WriteAllText(Opener, "#!/bin/sh" & vbLf & "printf %s ""$1"" > """ & Seen & ".tmp"" && mv """ & Seen & ".tmp"" """ & Seen & """" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & Opener).WaitForExit()
+        Dim Path As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", Folder & IO.Path.PathSeparator & Path)
+        Try
+            Using Form As Tool_Steel_Data = Open()
+                Form.LinkLabel1.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                    Invoke(Form.LinkLabel1, {New LinkLabelLinkClickedEventArgs(Form.LinkLabel1.Links(0))})
+                Dim Until As Date = Now.AddSeconds(10)
+                Do Until IO.File.Exists(Seen) OrElse Now > Until
+                    Threading.Thread.Sleep(50)
+                Loop
+                Assert.True(IO.File.Exists(Seen), "xdg-open was not called")
+                Assert.Equal("http://raldavex.ys168.com", IO.File.ReadAllText(Seen))
+                Assert.False(Form.IsDisposed)
+                Assert.True(Form.Visible)
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("PATH", Path)
+            IO.Directory.Delete(Folder, True)
+        End Try
+    End Sub
 End Class
