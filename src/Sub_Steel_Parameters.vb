@@ -6,7 +6,7 @@ Module Sub_Steel_Parameters
     ''' </summary>
     Public SteelGrade_China() As String = {"Q235", "Q345", "Q390"}
     Public fy_China() As Single = {235, 345, 390}
-    Public fu_China() As Single = {235, 345, 390}
+    Public fu_China() As Single = {370, 470, 490}
 
     Public SteelGrade_Europe() As String = {"S235", "S275", "S355", "S460"}
     Public fy_Europe() As Single = {235, 275, 355, 440}
@@ -18,8 +18,8 @@ Module Sub_Steel_Parameters
     Public fu_British() As Single = {430, 490, 550}
 
     Public SteelGrade_USA() As String = {"AS_1163 C250", "AS_1163 C350", "AS_1163 C450"}
-    Public fy_USA() As Single = {275, 355, 440}
-    Public fu_USA() As Single = {430, 490, 550}
+    Public fy_USA() As Single = {250, 350, 450}
+    Public fu_USA() As Single = {320, 430, 500}
 
     ''' <summary>
     ''' Fields of a module initialise in textual order, so these combined tables must stay below the

@@ -58,6 +58,7 @@ Public Class LookupTests
                 For i As Integer = 0 To SteelType.GetLength(0) - 1
                     Dim Table(,) As String = SteelType(i, 2)
                     Dim Headings As List(Of String) = Enumerable.Range(0, Table.GetLength(1)).Select(Function(j) Table(0, j).Trim).ToList
+                    If Headings.Contains("A") Then Assert.Equal("mm2", Table(1, Headings.IndexOf("A")).Trim)
                     For Each Heading As String In Drawn(SteelType(i, 1))
                         Dim Col As Integer = Heading.Split("|"c).Select(Function(Name) Headings.IndexOf(Name)).Max
                         Assert.True(Col > 0, SteelType(i, 0) & " lacks " & Heading)
