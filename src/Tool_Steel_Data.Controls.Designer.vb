@@ -175,7 +175,7 @@ Partial Class Tool_Steel_Data
     Friend WithEvents Label_Tra_b1 As System.Windows.Forms.Label
     Friend WithEvents Label_Tra_h As System.Windows.Forms.Label
     Friend WithEvents Txb_b1_4 As System.Windows.Forms.TextBox
-    Friend WithEvents Label_Tra2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txb_h_4 As System.Windows.Forms.TextBox
     Friend WithEvents Label30 As System.Windows.Forms.Label
     Friend WithEvents Tab_Circle As System.Windows.Forms.TabPage
     Friend WithEvents Grb_Circle_3 As System.Windows.Forms.GroupBox

@@ -106,7 +106,7 @@ Partial Class Tool_Steel_Data
         Me.Label_Tra_b1 = New System.Windows.Forms.Label()
         Me.Label_Tra_h = New System.Windows.Forms.Label()
         Me.Txb_b1_4 = New System.Windows.Forms.TextBox()
-        Me.Label_Tra2 = New System.Windows.Forms.TextBox()
+        Me.Txb_h_4 = New System.Windows.Forms.TextBox()
         Me.Label30 = New System.Windows.Forms.Label()
         Me.Tab_Circle = New System.Windows.Forms.TabPage()
         Me.Grb_Circle_3 = New System.Windows.Forms.GroupBox()

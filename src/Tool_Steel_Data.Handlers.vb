@@ -194,7 +194,7 @@ Partial Public Class Tool_Steel_Data
         Txb_h1_2.Text = 600
         Txb_b_3.Text = 200 : Txb_h_3.Text = 600
         Txb_b1_4.Text = 500 : Txb_b_4.Text = 700
-        Label_Tra2.Text = 800
+        Txb_h_4.Text = 800
         Txb_d_5.Text = 900
         Txb_d_6.Text = 900 : Txb_d1_6.Text = 850
         Txb_B_7.Text = 600
@@ -562,7 +562,7 @@ Partial Public Class Tool_Steel_Data
                 End If
             Case 3
                 If Read_Number(Txb_b1_4, Label_Tra_b1, RichTextBox4, b1_4) AndAlso Read_Number(Txb_b_4, Label_Tra_b, RichTextBox4, b_4) AndAlso
-                   Read_Number(Label_Tra2, Label_Tra_h, RichTextBox4, h_4) Then
+                   Read_Number(Txb_h_4, Label_Tra_h, RichTextBox4, h_4) Then
                     ' Isosceles, b1 on top and b at the bottom.
                     Dim a As Double = b1_4, b As Double = b_4, h As Double = h_4
                     Dim yc As Double = h * (b + 2 * a) / (3 * (a + b))

@@ -312,7 +312,7 @@ Partial Class Tool_Steel_Data
         Me.Grb_Tra_2.Controls.Add(Me.Label_Tra_b1)
         Me.Grb_Tra_2.Controls.Add(Me.Label_Tra_h)
         Me.Grb_Tra_2.Controls.Add(Me.Txb_b1_4)
-        Me.Grb_Tra_2.Controls.Add(Me.Label_Tra2)
+        Me.Grb_Tra_2.Controls.Add(Me.Txb_h_4)
         Me.Grb_Tra_2.Controls.Add(Me.Label30)
         Me.Grb_Tra_2.Location = New System.Drawing.Point(151, 2)
         Me.Grb_Tra_2.Name = "Grb_Tra_2"
@@ -382,12 +382,12 @@ Partial Class Tool_Steel_Data
         Me.Txb_b1_4.Size = New System.Drawing.Size(36, 21)
         Me.Txb_b1_4.TabIndex = 71
         '
-        'Label_Tra2
+        'Txb_h_4
         '
-        Me.Label_Tra2.Location = New System.Drawing.Point(74, 39)
-        Me.Label_Tra2.Name = "Label_Tra2"
-        Me.Label_Tra2.Size = New System.Drawing.Size(36, 21)
-        Me.Label_Tra2.TabIndex = 74
+        Me.Txb_h_4.Location = New System.Drawing.Point(74, 39)
+        Me.Txb_h_4.Name = "Txb_h_4"
+        Me.Txb_h_4.Size = New System.Drawing.Size(36, 21)
+        Me.Txb_h_4.TabIndex = 74
         '
         'Label30
         '

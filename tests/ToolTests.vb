@@ -67,7 +67,7 @@ Public Class ToolTests
         Using Form As Tool_Steel_Data = Open()
             Form.TabControl1.SelectedTab = Form.TabPage13
             Form.Tab_Input.SelectedTab = Form.Tab_Trap
-            Form.Label_Tra2.Text = ""
+            Form.Txb_h_4.Text = ""
             Form.Btn_Cal.PerformClick()
             Assert.Equal("请输入有效数值：" & Form.Label_Tra_h.Text, Form.RichTextBox4.Text)
         End Using
