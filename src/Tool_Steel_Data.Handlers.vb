@@ -9,7 +9,7 @@ Partial Public Class Tool_Steel_Data
     '截面设计
 
 
-    Private Sub Form_Steel_Steel_Data_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Tool_Steel_Data_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The grid row heights below are worked out once from Dgv_1's height at load, so the
         ' window is kept at a fixed size.
