@@ -50,7 +50,7 @@ Partial Public Class Tool_Steel_Data
         Dim Volume() As String = {"m3", "cm3", "mm3", "ft3", "in3"}
         Dim Force() As String = {"N", "KN", "kgf", "tf", "lbf"}
         Dim Stress() As String = {"N/m2(Pa)", "N/mm2(MPa)", "kgf/cm2", "psf", "psi"}
-        Dim Quality() As String = {"kg", "g", "t", "lb", "oz"}
+        Dim Mass() As String = {"kg", "g", "t", "lb", "oz"}
         Dim Density() As String = {"KN/m3", "N/mm3", "tf/m3", "kgf/m3", "lbf/ft3"}
 
         ' Row i, column j gives how many of unit j make one of unit i. For example, the "ft" row
@@ -105,7 +105,7 @@ Partial Public Class Tool_Steel_Data
         Unit_All(2) = Volume
         Unit_All(3) = Force
         Unit_All(4) = Stress
-        Unit_All(5) = Quality
+        Unit_All(5) = Mass
         Unit_All(6) = Density
 
         ' Each value is one of that unit expressed in the first unit of its list. For length, area
@@ -131,7 +131,7 @@ Partial Public Class Tool_Steel_Data
         Fill_StringArray_to_DataGrid_Fixed(Factor_V, Dgv_3, Volume, Volume, OneH, OneH)
         Fill_StringArray_to_DataGrid_Fixed(Factor_F, Dgv_4, Force, Force, OneH, OneH)
         Fill_StringArray_to_DataGrid_Fixed(Factor_S, Dgv_5, Stress, Stress, OneH, OneH)
-        Fill_StringArray_to_DataGrid_Fixed(Factor_M, Dgv_6, Quality, Quality, OneH, OneH)
+        Fill_StringArray_to_DataGrid_Fixed(Factor_M, Dgv_6, Mass, Mass, OneH, OneH)
         Fill_StringArray_to_DataGrid_Fixed(Factor_D, Dgv_7, Density, Density, OneH, OneH)
 
         cDgv(0) = Dgv_1
