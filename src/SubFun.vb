@@ -6,42 +6,32 @@ Module SubFun
     ''' Example: Polar((0,0), 10, 90) gives about (0,10).
     ''' </summary>
     Function Polar(Pt_Start, Len, Angle)
-        Dim Pt_End = New PointF
         Dim x, y As Single
         x = Pt_Start.x + Len * Cos(Angle * π / 180)
         y = Pt_Start.y + Len * Sin(Angle * π / 180)
-        Pt_End = New PointF(x, y)
-        Return Pt_End
+        Return New PointF(x, y)
     End Function
     ''' <summary>
     ''' Reflects across the vertical line x = Pt_Mid.x and keeps y.
     ''' </summary>
     Function Mirror_y(Pt_Input, Pt_Mid)
-        Dim Pt_Output = New PointF
-        Dim x, y, xm, ym As Single
+        Dim x, y, xm As Single
         x = Pt_Input.x
         y = Pt_Input.y
         xm = Pt_Mid.x
-        ym = Pt_Mid.y
         x = 2 * xm - x
-        y = y
-        Pt_Output = New PointF(x, y)
-        Return Pt_Output
+        Return New PointF(x, y)
     End Function
     ''' <summary>
     ''' Reflects across the horizontal line y = Pt_Mid.y and keeps x.
     ''' </summary>
     Function Mirror_x(Pt_Input, Pt_Mid)
-        Dim Pt_Output = New PointF
-        Dim x, y, xm, ym As Single
+        Dim x, y, ym As Single
         x = Pt_Input.x
         y = Pt_Input.y
-        xm = Pt_Mid.x
         ym = Pt_Mid.y
         y = 2 * ym - y
-        x = x
-        Pt_Output = New PointF(x, y)
-        Return Pt_Output
+        Return New PointF(x, y)
     End Function
     ''' <summary>
     ''' Returns {MinX, MaxX, MinY, MaxY} in that order. The seed comes from element 0, so an empty
@@ -73,15 +63,13 @@ Module SubFun
 
     End Function
     Function MidPt(Pt1, Pt2)
-        Dim Pt_Mid = New PointF
         Dim x, y As Single
         x = Pt1.x
         y = Pt1.y
         Dim xm, ym As Single
         xm = Pt2.x
         ym = Pt2.y
-        Pt_Mid = New PointF((x + xm) / 2, (y + ym) / 2)
-        Return Pt_Mid
+        Return New PointF((x + xm) / 2, (y + ym) / 2)
     End Function
     ''' <summary>
     ''' Maps a drawing point onto the picture so that (x_center, y_center) lands at the picture's
@@ -89,15 +77,13 @@ Module SubFun
     ''' picture 200x100, point (20,5) gives (120,50).
     ''' </summary>
     Function TransCord(Pt_Input, Ratio, x_center, y_center, Width_Pic, Height_Pic)
-        Dim Pt_Output = New PointF
         Dim x, y As Single
         x = Pt_Input.X
         y = Pt_Input.Y
         Dim xt, yt As Single
         xt = (x - x_center) * Ratio + Width_Pic / 2
         yt = -(y - y_center) * Ratio + Height_Pic / 2
-        Pt_Output = New PointF(xt, yt)
-        Return Pt_Output
+        Return New PointF(xt, yt)
     End Function
     ''' <summary>
     ''' The tip sits at endPointF and the two barbs point back 150 degrees either side of the line's
@@ -116,8 +102,7 @@ Module SubFun
                                       endPointF.Y + arrowSize * Sin(beta))
         Dim p2 As PointF = New PointF(endPointF.X + arrowSize * Cos(alpha),
                                       endPointF.Y + arrowSize * Sin(alpha))
-        Dim c As Color = color
-        Using sb As New SolidBrush(c)
+        Using sb As New SolidBrush(color)
             Dim points() As PointF = {endPointF, p1, p2}
             g.FillPolygon(sb, points)
         End Using
@@ -145,10 +130,7 @@ Module SubFun
                                       endPointF.Y + arrowSize * Sin(alpha))
 
 
-        Dim c As Color = color
-
-
-        Using sb As New SolidBrush(c)
+        Using sb As New SolidBrush(color)
 
             Dim points() As PointF = {endPointF, p1, p2}
             g.FillPolygon(sb, points)
